@@ -3,5 +3,11 @@ Partial Public Class Form3
 
 #Region " Windows Form Designer generated code "
 
+    Public Sub New()
+        MyBase.New()
+
+        InitializeComponent()
+    End Sub
+
 #End Region
 End Class
