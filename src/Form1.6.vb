@@ -464,8 +464,7 @@ Partial Public Class Form1
         ' don't compute with half-set values.
         If INIT Then
             x = CShort(OMVwtMF.Value + OMVwtC.Value + OMVwtT.Value)
-            ' With all weights at zero the result is 0, but the label text is left unchanged and
-            ' only its colour is updated.
+            ' With all weights at zero the result is 0.
             If x = 0 Then
                 OverVal = 0S
             Else
@@ -473,8 +472,8 @@ Partial Public Class Form1
                 ' Example: MarketVal 40 (weight 2), CalVal 10 (1), TechVal -20 (1) gives 70/4 =
                 ' 17.5, which rounds to 18.
                 OverVal = CShort(OverVal / x)
-                OverValue.Text = CStr(OverVal)
             End If
+            OverValue.Text = CStr(OverVal)
             TextColor(OverVal, OverValue)
         End If
 
@@ -575,8 +574,8 @@ Partial Public Class Form1
             ' leaves the Short range.
             TechVal = CShort(TechWtD.Value * TValD + TechWtN.Value * TValN + TechWtS.Value * TValS + TechWtB.Value * TValB)
             TechVal = CShort(TechVal / x)
-            TechValue.Text = CStr(TechVal)
         End If
+        TechValue.Text = CStr(TechVal)
 
         TextColor(TechVal, TechValue)
 

@@ -36,6 +36,18 @@ Partial Public Class Form1
         CalcTechVal(0)
     End Sub
 
+    Private Sub MSudD_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MSudD.ValueChanged
+        CalcTechVal(1)
+    End Sub
+
+    Private Sub MSudN_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MSudN.ValueChanged
+        CalcTechVal(2)
+    End Sub
+
+    Private Sub MSudS_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MSudS.ValueChanged
+        CalcTechVal(3)
+    End Sub
+
 #Region "Demo"
 
     ''' <summary>
