@@ -3,17 +3,20 @@ Imports System.Reflection
 ''' <summary>
 ''' Runs a test body on its own UI thread, the way the program runs its windows, and answers the
 ''' modal windows it opens: each message box is recorded in Alerts as "title: text" and closed; a
-''' file dialog gets FileName typed in and OK, or is cancelled when FileName is Nothing.
+''' file dialog gets FileName typed in and OK, or is cancelled when FileName is Nothing; a print
+''' dialog gets OK when PrintOK is set, else it is cancelled.
 ''' </summary>
 Public Module Ui
 
     Public Alerts As New List(Of String)
     Public FileName As String
+    Public PrintOK As Boolean
 
     Public Sub Run(ByVal body As Action)
         Dim failure As Exception = Nothing
         Alerts.Clear()
         FileName = Nothing
+        PrintOK = False
         Dim t As New Threading.Thread(
             Sub()
                 Dim timer As New Timer With {.Interval = 100}
@@ -56,6 +59,8 @@ Public Module Ui
                     If TypeOf dialog Is FileDialog AndAlso FileName IsNot Nothing Then
                         Field(dialog, GetType(FileDialog), "fileNameComboBox").Text = FileName
                         Field(dialog, GetType(FileDialog), "openSaveButton").PerformClick()
+                    ElseIf TypeOf dialog Is PrintDialog Then
+                        Field(dialog, GetType(PrintDialog), If(PrintOK, "accept_button", "cancel_button")).PerformClick()
                     Else
                         f.Close()
                     End If
