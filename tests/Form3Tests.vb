@@ -86,8 +86,6 @@ Public Class Form3Tests
                 f.MgrUD1.Value = 1
                 Assert.Equal(f.colorbar2.BackColor, f.Signal1.BackColor)
                 ' A price that is not a number: alert, white signal, the other rows still computed.
-                Ctl(f, "SupTBox2").Text = "1" : Ctl(f, "EntryTBox2").Text = "2" : Ctl(f, "ExitTBox2").Text = "4"
-                Ctl(f, "ResTBox2").Text = "5"
                 Prices(f, 2, 1, 2, 9, 4, 5)
                 Ui.Alerts.Clear()
                 Prices(f, 1, 10, 20, "abc", 40, 50)
