@@ -99,6 +99,9 @@ Public Class Form2Tests
         Public Overrides Function OnStartPage(ByVal document As Drawing.Printing.PrintDocument, ByVal e As Drawing.Printing.PrintPageEventArgs) As Graphics
             Return Graphics.FromImage(Page)
         End Function
+        Public Overrides Sub OnEndPage(ByVal document As Drawing.Printing.PrintDocument, ByVal e As Drawing.Printing.PrintPageEventArgs)
+            e.Graphics.Dispose()
+        End Sub
     End Class
 
     <Fact>
