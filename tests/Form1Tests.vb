@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Stock_Market_Model
-
 Public Class Form1Tests
 
     Private Shared Function Analyzer() As Form1

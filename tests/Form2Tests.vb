@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports Stock_Market_Model
-
 Public Class Form2Tests
 
     Private Shared Function Sectors() As Form2

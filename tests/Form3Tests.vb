@@ -1,5 +1,3 @@
-Imports Stock_Market_Model
-
 Public Class Form3Tests
 
     Private Shared Function Tracker() As Form3

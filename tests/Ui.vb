@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Runs a test body on its own UI thread, the way the program runs its windows, and answers the
 ''' modal windows it opens: each message box is recorded in Alerts as "title: text" and closed; a
