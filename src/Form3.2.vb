@@ -229,7 +229,7 @@ Partial Public Class Form3
         If Trim(AddSymTBox.Text) <> "" Then StkLabel(n).Text = Trim(AddSymTBox.Text)
         StkSecLab(n).Text = SectListBox.SelectedItem
         PLab(n).Text = PatListBox.SelectedItem
-        term(n) = TermListBox.SelectedItem
+        term(n) = If(TermListBox.SelectedItem, "")
         TLab(n).Text = Strings.Left(term(n), 1)
         AddSymTBox.Text = ""
         ListStocks()

@@ -89,49 +89,19 @@ Public Class Form2Tests
         IO.File.Delete(path)
     End Sub
 
-    ''' <summary>Stands in for the printer: each page is drawn on a bitmap.</summary>
-    Private Class PagePrinter
-        Inherits Drawing.Printing.PrintController
-        Public Page As New Bitmap(850, 1100)
-        Public Overrides Function OnStartPage(ByVal document As Drawing.Printing.PrintDocument, ByVal e As Drawing.Printing.PrintPageEventArgs) As Graphics
-            Return Graphics.FromImage(Page)
-        End Function
-        Public Overrides Sub OnEndPage(ByVal document As Drawing.Printing.PrintDocument, ByVal e As Drawing.Printing.PrintPageEventArgs)
-            e.Graphics.Dispose()
-        End Sub
-    End Class
-
     <Fact>
     Public Sub PrintDrawsTheCapturedWindow()
         Ui.Run(
             Sub()
+                ' Checked inside the black Energy/Oil label.
                 Dim f = Sectors()
-                Dim printer As New PagePrinter
-                f.PrintDocument1.PrintController = printer
-                Ui.PrintOK = True
-                f.MenuItemF3.PerformClick()
-                Assert.Equal({"Action Performed: Print done"}, Ui.Alerts)
-                Assert.Equal(f.Size, PrintModule1.memoryImage.Size)
-                ' A point inside the black Energy/Oil label, in the window and on the page at (75, 50).
-                Dim p = f.PointToScreen(f.SecLabel1.Location + New Size(3, 3)) - New Size(f.Location)
-                Assert.Equal(Color.Black.ToArgb(), PrintModule1.memoryImage.GetPixel(p.X, p.Y).ToArgb())
-                Assert.Equal(Color.Black.ToArgb(), printer.Page.GetPixel(75 + p.X, 50 + p.Y).ToArgb())
-                Ui.PrintOK = False
-                f.MenuItemF3.PerformClick()
-                Assert.Equal("Print Alert!: Print Cancel", Ui.Alerts.Last)
+                PrintsTheWindow(f, f.PrintDocument1, f.MenuItemF3, f.SecLabel1)
             End Sub)
     End Sub
 
     <Fact>
     Public Sub HelpInfoOpensTheGuide()
-        Dim home = Environment.CurrentDirectory
-        Ui.Run(
-            Sub()
-                Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-                Sectors().MenuItemH1.PerformClick()
-                Assert.Equal(IO.File.ReadAllText("SMM-user_guide.txt"), Application.OpenForms.OfType(Of FormH).Single().TextBox1.Text)
-            End Sub)
-        Environment.CurrentDirectory = home
+        Ui.Run(Sub() ShowsTheGuide(Sectors().MenuItemH1))
     End Sub
 
 End Class

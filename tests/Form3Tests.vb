@@ -168,8 +168,10 @@ Public Class Form3Tests
         Ui.Run(
             Sub()
                 Dim f = Tracker()
+                ' A has no Term chosen: it comes back with a blank T.
+                Add(f, "A", 2)
                 f.TermListBox.SelectedIndex = 4
-                Add(f, "A", 2) : Add(f, "B")
+                Add(f, "B")
                 Prices(f, 1, 1.5, 2, 3, 4, 5)
                 f.LimitUD2.Value = 3 : f.DaysUD2.Value = -2 : f.MgrUD2.Value = 1
                 Ui.FileName = path
@@ -188,8 +190,31 @@ Public Class Form3Tests
                     Assert.Equal(Ctl(f, "Signal" & n).BackColor, Ctl(g, "Signal" & n).BackColor)
                 Next
                 Assert.Equal("Action Performed: Data Loaded", Ui.Alerts.Last)
+                ' Another form's header is refused and the rows stay as they were.
+                IO.File.WriteAllText(path, """DRJ File/Form 2"",1,""+1""")
+                g.MenuItemF1.PerformClick()
+                Assert.Equal("File Alert!: Not Valid DRJ file", Ui.Alerts.Last)
+                Assert.Equal("A,B", Stocks(g))
+                Assert.Equal("A", g.StkLabel1.Text)
             End Sub)
         IO.File.Delete(path)
+    End Sub
+
+    <Fact>
+    Public Sub PrintDrawsTheCapturedWindow()
+        Ui.Run(
+            Sub()
+                ' Checked inside the colour bar's BUY step. The tracker is wider than the cascade's later places leave room for
+                ' on the screen, so it prints from the corner.
+                Dim f As New Form3 With {.StartPosition = FormStartPosition.Manual}
+                f.Show()
+                PrintsTheWindow(f, f.PrintDocument1, f.MenuItemF3, f.colorbar1)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HelpInfoOpensTheGuide()
+        Ui.Run(Sub() ShowsTheGuide(Tracker().MenuItemH1))
     End Sub
 
 End Class

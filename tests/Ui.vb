@@ -66,4 +66,47 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' Prints form f from its File > Print menu onto a PagePrinter: the captured window stands on the
+    ''' page at (75, 50), checked at a point inside spot. A second print is cancelled.
+    ''' </summary>
+    Public Sub PrintsTheWindow(ByVal f As Form, ByVal document As Drawing.Printing.PrintDocument, ByVal print As MenuItem, ByVal spot As Control)
+        Dim printer As New PagePrinter
+        document.PrintController = printer
+        PrintOK = True
+        print.PerformClick()
+        Assert.Equal({"Action Performed: Print done"}, Alerts)
+        Assert.Equal(f.Size, PrintModule1.memoryImage.Size)
+        Dim p = f.PointToScreen(spot.Location + New Size(3, 3)) - New Size(f.Location)
+        Assert.Equal(spot.BackColor.ToArgb(), PrintModule1.memoryImage.GetPixel(p.X, p.Y).ToArgb())
+        Assert.Equal(spot.BackColor.ToArgb(), printer.Page.GetPixel(75 + p.X, 50 + p.Y).ToArgb())
+        PrintOK = False
+        print.PerformClick()
+        Assert.Equal("Print Alert!: Print Cancel", Alerts.Last)
+    End Sub
+
+    ''' <summary>Help > Help Info, clicked in the program's folder, shows the guide's text in FormH.</summary>
+    Public Sub ShowsTheGuide(ByVal help As MenuItem)
+        Dim home = Environment.CurrentDirectory
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Try
+            help.PerformClick()
+            Assert.Equal(IO.File.ReadAllText("SMM-user_guide.txt"), Application.OpenForms.OfType(Of FormH).Single().TextBox1.Text)
+        Finally
+            Environment.CurrentDirectory = home
+        End Try
+    End Sub
+
 End Module
+
+''' <summary>Stands in for the printer: each page is drawn on a bitmap.</summary>
+Public Class PagePrinter
+    Inherits Drawing.Printing.PrintController
+    Public Page As New Bitmap(850, 1100)
+    Public Overrides Function OnStartPage(ByVal document As Drawing.Printing.PrintDocument, ByVal e As Drawing.Printing.PrintPageEventArgs) As Graphics
+        Return Graphics.FromImage(Page)
+    End Function
+    Public Overrides Sub OnEndPage(ByVal document As Drawing.Printing.PrintDocument, ByVal e As Drawing.Printing.PrintPageEventArgs)
+        e.Graphics.Dispose()
+    End Sub
+End Class
