@@ -206,6 +206,8 @@ Partial Public Class Form1
             ' last choice.
             PrintDialog1.PrinterSettings = New Printing.PrinterSettings
             If (PrintDialog1.ShowDialog() = DialogResult.OK) Then
+                ' The document prints with the printer and options chosen in the dialog.
+                PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
                 ' The window must be captured before Print, because PrintPage only draws
                 ' memoryImage.
                 Call CaptureScreen(Me)

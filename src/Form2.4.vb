@@ -57,9 +57,8 @@ Partial Public Class Form2
         ' DUD Series one, today's limit up/ limit down input box
         w = LimitUD1.Value
         x = today1.Value
-        ' Dud text must parse as an Int16. Empty or non-numeric text makes the conversion throw
-        ' and stops the remaining sectors for this click.
-        y = CType(Dud1.Text, Int16)
+        ' Val reads the Dud text's leading number, so empty or non-numeric text counts as 0.
+        y = CType(Val(Dud1.Text), Int16)
         If x <> 0 Then
             ' Today is cleared before the count is stored, so a second click without new input
             ' leaves this sector unchanged instead of adding the same day twice.
@@ -74,7 +73,7 @@ Partial Public Class Form2
         ' DUD Series two, today's limit up/ limit down input box
         w = LimitUD2.Value
         x = today2.Value
-        y = CType(Dud2.Text, Int16)
+        y = CType(Val(Dud2.Text), Int16)
         If x <> 0 Then
             today2.Value = 0
             calcDud(x, y)
@@ -86,7 +85,7 @@ Partial Public Class Form2
         ' DUD Series three, today's limit up/ limit down input box
         w = LimitUD3.Value
         x = today3.Value
-        y = CType(Dud3.Text, Int16)
+        y = CType(Val(Dud3.Text), Int16)
         If x <> 0 Then
             today3.Value = 0
             calcDud(x, y)
@@ -98,7 +97,7 @@ Partial Public Class Form2
         ' DUD Series four, today's limit up/ limit down input box
         w = LimitUD4.Value
         x = today4.Value
-        y = CType(Dud4.Text, Int16)
+        y = CType(Val(Dud4.Text), Int16)
         If x <> 0 Then
             today4.Value = 0
             calcDud(x, y)
@@ -110,7 +109,7 @@ Partial Public Class Form2
         ' DUD Series five, today's limit up/ limit down input box
         w = LimitUD5.Value
         x = today5.Value
-        y = CType(Dud5.Text, Int16)
+        y = CType(Val(Dud5.Text), Int16)
         If x <> 0 Then
             today5.Value = 0
             calcDud(x, y)
@@ -123,7 +122,7 @@ Partial Public Class Form2
         ' DUD Series six, today's limit up/ limit down input box
         w = LimitUD6.Value
         x = today6.Value
-        y = CType(Dud6.Text, Int16)
+        y = CType(Val(Dud6.Text), Int16)
         If x <> 0 Then
             today6.Value = 0
             calcDud(x, y)
@@ -136,7 +135,7 @@ Partial Public Class Form2
         ' DUD Series seven, today's limit up/ limit down input box
         w = LimitUD7.Value
         x = today7.Value
-        y = CType(Dud7.Text, Int16)
+        y = CType(Val(Dud7.Text), Int16)
         If x <> 0 Then
             today7.Value = 0
             calcDud(x, y)
@@ -148,7 +147,7 @@ Partial Public Class Form2
         ' DUD Series eight, today's limit up/ limit down input box
         w = LimitUD8.Value
         x = today8.Value
-        y = CType(Dud8.Text, Int16)
+        y = CType(Val(Dud8.Text), Int16)
         If x <> 0 Then
             today8.Value = 0
             calcDud(x, y)
@@ -161,7 +160,7 @@ Partial Public Class Form2
         ' DUD Series nine, today's limit up/ limit down input box
         w = LimitUD9.Value
         x = today9.Value
-        y = CType(Dud9.Text, Int16)
+        y = CType(Val(Dud9.Text), Int16)
         If x <> 0 Then
             today9.Value = 0
             calcDud(x, y)
@@ -174,7 +173,7 @@ Partial Public Class Form2
         ' DUD Series 10, today's limit up/ limit down input box
         w = LimitUD10.Value
         x = today10.Value
-        y = CType(Dud10.Text, Int16)
+        y = CType(Val(Dud10.Text), Int16)
         If x <> 0 Then
             today10.Value = 0
             calcDud(x, y)
@@ -186,7 +185,7 @@ Partial Public Class Form2
         ' DUD Series 11, today's limit up/ limit down input box
         w = LimitUD11.Value
         x = today11.Value
-        y = CType(Dud11.Text, Int16)
+        y = CType(Val(Dud11.Text), Int16)
         If x <> 0 Then
             today11.Value = 0
             calcDud(x, y)
@@ -199,7 +198,7 @@ Partial Public Class Form2
         ' DUD Series 12, today's limit up/ limit down input box
         w = LimitUD12.Value
         x = today12.Value
-        y = CType(Dud12.Text, Int16)
+        y = CType(Val(Dud12.Text), Int16)
         If x <> 0 Then
             today12.Value = 0
             calcDud(x, y)
@@ -211,7 +210,7 @@ Partial Public Class Form2
         ' DUD Series 13, today's limit up/ limit down input box
         w = LimitUD13.Value
         x = today13.Value
-        y = CType(Dud13.Text, Int16)
+        y = CType(Val(Dud13.Text), Int16)
         If x <> 0 Then
             today13.Value = 0
             calcDud(x, y)
@@ -223,7 +222,7 @@ Partial Public Class Form2
         ' DUD Series 14, today's limit up/ limit down input box
         w = LimitUD14.Value
         x = today14.Value
-        y = CType(Dud14.Text, Int16)
+        y = CType(Val(Dud14.Text), Int16)
         If x <> 0 Then
             today14.Value = 0
             calcDud(x, y)
@@ -236,7 +235,7 @@ Partial Public Class Form2
         ' DUD Series 15, today's limit up/ limit down input box
         w = LimitUD15.Value
         x = today15.Value
-        y = CType(Dud15.Text, Int16)
+        y = CType(Val(Dud15.Text), Int16)
         If x <> 0 Then
             today15.Value = 0
             calcDud(x, y)
@@ -266,8 +265,8 @@ Partial Public Class Form2
             Else
                 z = x
             End If
-            ' Positive counts get an explicit "+" so the text box shows the direction. CType to
-            ' Int16 still parses "+4" back to 4 on the next click.
+            ' Positive counts get an explicit "+" so the text box shows the direction. Val still
+            ' reads "+4" back as 4 on the next click.
             tmpstr = "+" & z
         ElseIf x < 0 Then
             If y <= 0 Then
@@ -355,99 +354,99 @@ Partial Public Class Form2
         'sub changes back and  forecolor of text boxes reflecting color array as LimitUD value changes
         'call picolor routine (variables w and z)
         w = LimitUD1.Value
-        ' Throws if the Dud text is not a valid Int16, as in the register click.
-        z = CType(Dud1.Text, Int16)
+        ' Empty or non-numeric Dud text counts as 0, as in the register click.
+        z = CType(Val(Dud1.Text), Int16)
         Call picolor(w, z)
         Color1.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD2.ValueChanged
         w = LimitUD2.Value
-        z = CType(Dud2.Text, Int16)
+        z = CType(Val(Dud2.Text), Int16)
         Call picolor(w, z)
         Color2.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD3.ValueChanged
         w = LimitUD3.Value
-        z = CType(Dud3.Text, Int16)
+        z = CType(Val(Dud3.Text), Int16)
         Call picolor(w, z)
         Color3.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD4.ValueChanged
         w = LimitUD4.Value
-        z = CType(Dud4.Text, Int16)
+        z = CType(Val(Dud4.Text), Int16)
         Call picolor(w, z)
         Color4.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD5_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD5.ValueChanged
         w = LimitUD5.Value
-        z = CType(Dud5.Text, Int16)
+        z = CType(Val(Dud5.Text), Int16)
         Call picolor(w, z)
         Color5.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD6_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD6.ValueChanged
         w = LimitUD6.Value
-        z = CType(Dud6.Text, Int16)
+        z = CType(Val(Dud6.Text), Int16)
         Call picolor(w, z)
         Color6.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD7_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD7.ValueChanged
         w = LimitUD7.Value
-        z = CType(Dud7.Text, Int16)
+        z = CType(Val(Dud7.Text), Int16)
         Call picolor(w, z)
         Color7.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD8_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD8.ValueChanged
         w = LimitUD8.Value
-        z = CType(Dud8.Text, Int16)
+        z = CType(Val(Dud8.Text), Int16)
         Call picolor(w, z)
         Color8.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD9_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD9.ValueChanged
         w = LimitUD9.Value
-        z = CType(Dud9.Text, Int16)
+        z = CType(Val(Dud9.Text), Int16)
         Call picolor(w, z)
         Color9.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD10_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD10.ValueChanged
         w = LimitUD10.Value
-        z = CType(Dud10.Text, Int16)
+        z = CType(Val(Dud10.Text), Int16)
         Call picolor(w, z)
         Color10.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD11_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD11.ValueChanged
         w = LimitUD11.Value
-        z = CType(Dud11.Text, Int16)
+        z = CType(Val(Dud11.Text), Int16)
         Call picolor(w, z)
         Color11.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD12_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD12.ValueChanged
         w = LimitUD12.Value
-        z = CType(Dud12.Text, Int16)
+        z = CType(Val(Dud12.Text), Int16)
         Call picolor(w, z)
         Color12.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD13_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD13.ValueChanged
         w = LimitUD13.Value
-        z = CType(Dud13.Text, Int16)
+        z = CType(Val(Dud13.Text), Int16)
         Call picolor(w, z)
         Color13.BackColor = tcolor
     End Sub
 
     Private Sub LimitUD14_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitUD14.ValueChanged
         w = LimitUD14.Value
-        z = CType(Dud14.Text, Int16)
+        z = CType(Val(Dud14.Text), Int16)
         Call picolor(w, z)
         Color14.BackColor = tcolor
     End Sub
@@ -460,7 +459,7 @@ Partial Public Class Form2
             z = 0
             fudge = 1
         Else
-            z = CType(Dud15.Text, Int16)
+            z = CType(Val(Dud15.Text), Int16)
         End If
 
         Call picolor(w, z)

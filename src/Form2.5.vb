@@ -169,6 +169,8 @@ Partial Public Class Form2
             ' printer instead of the last choice.
             Me.PrintDialog1.PrinterSettings = New Printing.PrinterSettings
             If Me.PrintDialog1.ShowDialog() = DialogResult.OK Then
+                ' The document prints with the printer and options chosen in the dialog.
+                Me.PrintDocument1.PrinterSettings = Me.PrintDialog1.PrinterSettings
                 ' The snapshot must be captured before Print. PrintPage only draws
                 ' PrintModule1.memoryImage and does not capture anything itself.
                 CaptureScreen(Me)

@@ -374,6 +374,7 @@ Partial Public Class Form3
         Try
             Me.PrintDialog1.PrinterSettings = New Printing.PrinterSettings
             If Me.PrintDialog1.ShowDialog() = DialogResult.OK Then
+                Me.PrintDocument1.PrinterSettings = Me.PrintDialog1.PrinterSettings
                 CaptureScreen(Me)
                 Me.PrintDocument1.Print()
                 MsgBox("Print done", MsgBoxStyle.OkOnly, "Action Performed")

@@ -22,11 +22,13 @@ Public Class Form2Tests
                 Register(f, 2, "+2", 1, -1)
                 Register(f, 3, "5", 1, 0)
                 Register(f, 4, "-2", 1, -2)
+                ' An emptied count box counts as 0, for its limit and for the register.
+                Register(f, 5, "", 2, 1)
                 f.Color3.BackColor = Color.White
                 f.RegButton.PerformClick()
-                Assert.Equal({"+4", "-1", "5", "-4"}, {f.Dud1.Text, f.Dud2.Text, f.Dud3.Text, f.Dud4.Text})
-                Assert.Equal({Color.Salmon, Color.LightGreen, Color.White, Color.DarkGreen},
-                             {f.Color1.BackColor, f.Color2.BackColor, f.Color3.BackColor, f.Color4.BackColor})
+                Assert.Equal({"+4", "-1", "5", "-4", "+1"}, {f.Dud1.Text, f.Dud2.Text, f.Dud3.Text, f.Dud4.Text, f.Dud5.Text})
+                Assert.Equal({Color.Salmon, Color.LightGreen, Color.White, Color.DarkGreen, Color.MistyRose},
+                             {f.Color1.BackColor, f.Color2.BackColor, f.Color3.BackColor, f.Color4.BackColor, f.Color5.BackColor})
                 Assert.Equal({0D, 0D, 0D}, {f.today1.Value, f.today2.Value, f.today4.Value})
                 ' A second click with no new input changes nothing.
                 f.RegButton.PerformClick()

@@ -2,7 +2,7 @@
 ''' Runs a test body on its own UI thread, the way the program runs its windows, and answers the
 ''' modal windows it opens: each message box is recorded in Alerts as "title: text" and closed; a
 ''' file dialog gets FileName typed in and OK, or is cancelled when FileName is Nothing; a print
-''' dialog gets OK when PrintOK is set, else it is cancelled.
+''' dialog gets two copies chosen and OK when PrintOK is set, else it is cancelled.
 ''' </summary>
 Public Module Ui
 
@@ -58,6 +58,7 @@ Public Module Ui
                         Field(dialog, GetType(FileDialog), "fileNameComboBox").Text = FileName
                         Field(dialog, GetType(FileDialog), "openSaveButton").PerformClick()
                     ElseIf TypeOf dialog Is PrintDialog Then
+                        Field(dialog, GetType(PrintDialog), "updown_copies").Value = 2
                         Field(dialog, GetType(PrintDialog), If(PrintOK, "accept_button", "cancel_button")).PerformClick()
                     Else
                         f.Close()
@@ -68,7 +69,8 @@ Public Module Ui
 
     ''' <summary>
     ''' Prints form f from its File > Print menu onto a PagePrinter: the captured window stands on the
-    ''' page at (75, 50), checked at a point inside spot. A second print is cancelled.
+    ''' page at (75, 50), checked at a point inside spot, with the copies chosen in the dialog. A
+    ''' second print is cancelled.
     ''' </summary>
     Public Sub PrintsTheWindow(ByVal f As Form, ByVal document As Drawing.Printing.PrintDocument, ByVal print As MenuItem, ByVal spot As Control)
         Dim printer As New PagePrinter
@@ -76,6 +78,7 @@ Public Module Ui
         PrintOK = True
         print.PerformClick()
         Assert.Equal({"Action Performed: Print done"}, Alerts)
+        Assert.Equal(2S, document.PrinterSettings.Copies)
         Assert.Equal(f.Size, PrintModule1.memoryImage.Size)
         Dim p = f.PointToScreen(spot.Location + New Size(3, 3)) - New Size(f.Location)
         Assert.Equal(spot.BackColor.ToArgb(), PrintModule1.memoryImage.GetPixel(p.X, p.Y).ToArgb())
