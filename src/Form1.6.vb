@@ -41,9 +41,9 @@ Partial Public Class Form1
         mnth = 0S : day31 = 0S : day7 = 0S : yr = 0S
 
         Try
-            mnth = (Month(DateString))
-            day31 = (Day(DateString))
-            day7 = CByte(Weekday(DateString, FirstDayOfWeek.Sunday))
+            mnth = (Month(Today))
+            day31 = (Day(Today))
+            day7 = CByte(Weekday(Today, FirstDayOfWeek.Sunday))
             ' Weekday with Sunday first returns 1..7. This remaps the result so Monday is 1 and
             ' Sunday is 7, e.g. Wednesday 4 becomes 3.
             If day7 < 2 Then
@@ -54,7 +54,7 @@ Partial Public Class Form1
 
             limra0(day7, 7)
 
-            yr = CShort((Year(DateString)))
+            yr = CShort((Year(Today)))
         Catch
             ' day31 is defaulted only when mnth also failed, and yr only when day7 also failed. A
             ' part read before the failure keeps its value.
@@ -671,7 +671,8 @@ Partial Public Class Form1
         Else
             PEyrLab.Visible = False
         End If
-        dateLab.Text = Mons(mnth) & " " & CStr(day31) & ", " & CStr(yr)
+        ' A date error shown by Form1_Load stays, rather than the defaulted date.
+        If dateLab.Text <> "<<date error>>" Then dateLab.Text = Mons(mnth) & " " & CStr(day31) & ", " & CStr(yr)
 
         calcQtr()
 
@@ -857,8 +858,9 @@ Partial Public Class Form1
                     If d7 = 2 Then                           'sets yday to new mondy value
                         yday = mondy
                         limra(yday, 1)
+                    Else
+                        yday = CShort(CalValYd.Value)
                     End If
-                    yday = CShort(CalValYd.Value)
                     zz = 2 * yday
                 Case 2S
                     ystr = CalValD.Text

@@ -140,8 +140,8 @@ Partial Public Class Form1
         ' up/down streak. Any caller that needs the real Yesterday value must read CalValYd again
         ' afterwards.
         yday = daysUD  ' global Yday
-        ' day7 + 1 can be 6, 7 or 8, and yd's Case Is > 4 covers all of them.
-        Call yd(day7 + 1)     ' Tom Yday
+        ' m is tomorrow's weekday, so after a Friday or weekend yd takes Monday's row.
+        Call yd(m)     ' Tom Yday
         yy = (YDval)
         ' tomv still holds the result of the previous tomw call here, so each call feeds the last
         ' one and the output depends on how often tomw has run, not only on the current inputs.

@@ -168,27 +168,32 @@ Partial Public Class Form1
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Loadfile = SaveFileDialog1.FileName
             ' Output mode replaces any existing file of that name.
-            FileOpen(1, Loadfile, OpenMode.Output)
-            WriteLine(1, filehead)
-            For i = 1 To 10
-                ' Write keeps all ten pairs and the next WriteLine items on one line; the reader
-                ' does not depend on line layout.
-                Write(1, MFStrgth(i), MFval(i))
-            Next
-            WriteLine(1, MFrev, VIXval.Value)
-            WriteLine(1, MSudD.Value, MSudN.Value, MSudS.Value)
-            WriteLine(1, TechWtD.Value, SupportD.Value, CurLevelD.Value, ResistD.Value)
-            WriteLine(1, TechWtN.Value, SupportN.Value, CurLevelN.Value, ResistN.Value)
-            WriteLine(1, TechWtS.Value, SupportS.Value, CurLevelS.Value, ResistS.Value)
-            WriteLine(1, TechWtB.Value, SupportBK.Value, CurLevelBK.Value, ResistBK.Value)
-            WriteLine(1, CalStrQ.Value, CalStrM.Value, CalStrW.Value, CalStrD.Value, CalStrS.Value)
-            ' The current quarter is stored so a later load can tell whether the saved Q1st is
-            ' still current.
-            WriteLine(1, Qtr, Q1st)
-            WriteLine(1, CalValMon.Value, CalValYd.Value, DayCycUD.Value)
-            WriteLine(1, OMVwtMF.Value, OMVwtT.Value, OMVwtC.Value)
-            FileClose(1)
-            MsgBox("Data Saved", 0, "Action Performed")
+            Try
+                FileOpen(1, Loadfile, OpenMode.Output)
+                WriteLine(1, filehead)
+                For i = 1 To 10
+                    ' Write keeps all ten pairs and the next WriteLine items on one line; the reader
+                    ' does not depend on line layout.
+                    Write(1, MFStrgth(i), MFval(i))
+                Next
+                WriteLine(1, MFrev, VIXval.Value)
+                WriteLine(1, MSudD.Value, MSudN.Value, MSudS.Value)
+                WriteLine(1, TechWtD.Value, SupportD.Value, CurLevelD.Value, ResistD.Value)
+                WriteLine(1, TechWtN.Value, SupportN.Value, CurLevelN.Value, ResistN.Value)
+                WriteLine(1, TechWtS.Value, SupportS.Value, CurLevelS.Value, ResistS.Value)
+                WriteLine(1, TechWtB.Value, SupportBK.Value, CurLevelBK.Value, ResistBK.Value)
+                WriteLine(1, CalStrQ.Value, CalStrM.Value, CalStrW.Value, CalStrD.Value, CalStrS.Value)
+                ' The current quarter is stored so a later load can tell whether the saved Q1st is
+                ' still current.
+                WriteLine(1, Qtr, Q1st)
+                WriteLine(1, CalValMon.Value, CalValYd.Value, DayCycUD.Value)
+                WriteLine(1, OMVwtMF.Value, OMVwtT.Value, OMVwtC.Value)
+                FileClose(1)
+                MsgBox("Data Saved", 0, "Action Performed")
+            Catch
+                MsgBox("File Error", 0, "File Alert!")
+                FileClose(1)
+            End Try
         Else
             xstr = "Cancel"
             MsgBox("File " & xstr, 0, "File Alert!")

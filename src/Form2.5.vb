@@ -127,30 +127,35 @@ Partial Public Class Form2
         SaveFileDialog1.Filter = "DRJ files(*.drj)|*.drj|text files(*.txt)|*.txt"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Loadfile = SaveFileDialog1.FileName
-            FileOpen(1, Loadfile, OpenMode.Output)
-            ' The header must be the first field, because the loader compares its first field with
-            ' filehead and rejects the file if they differ.
-            WriteLine(1, filehead)
-            ' WriteLine separates fields with commas, puts quotes around strings and ends each row
-            ' with a line break. Input reads field by field, so only the field order matters to
-            ' the loader, not the line layout.
-            WriteLine(1, today1.Value, Dud1.Text, LimitUD1.Value, RSud1.Value)
-            WriteLine(1, today2.Value, Dud2.Text, LimitUD2.Value, RSud2.Value)
-            WriteLine(1, today3.Value, Dud3.Text, LimitUD3.Value, RSud3.Value)
-            WriteLine(1, today4.Value, Dud4.Text, LimitUD4.Value, RSud4.Value)
-            WriteLine(1, today5.Value, Dud5.Text, LimitUD5.Value, RSud5.Value)
-            WriteLine(1, today6.Value, Dud6.Text, LimitUD6.Value, RSud6.Value)
-            WriteLine(1, today7.Value, Dud7.Text, LimitUD7.Value, RSud7.Value)
-            WriteLine(1, today8.Value, Dud8.Text, LimitUD8.Value, RSud8.Value)
-            WriteLine(1, today9.Value, Dud9.Text, LimitUD9.Value, RSud9.Value)
-            WriteLine(1, today10.Value, Dud10.Text, LimitUD10.Value, RSud10.Value)
-            WriteLine(1, today11.Value, Dud11.Text, LimitUD11.Value, RSud11.Value)
-            WriteLine(1, today12.Value, Dud12.Text, LimitUD12.Value, RSud12.Value)
-            WriteLine(1, today13.Value, Dud13.Text, LimitUD13.Value, RSud13.Value)
-            WriteLine(1, today14.Value, Dud14.Text, LimitUD14.Value, RSud14.Value)
-            WriteLine(1, today15.Value, Dud15.Text, LimitUD15.Value, RSud15.Value)
-            FileClose(1)
-            MsgBox("Data Saved", MsgBoxStyle.OkOnly, "Action Performed")
+            Try
+                FileOpen(1, Loadfile, OpenMode.Output)
+                ' The header must be the first field, because the loader compares its first field with
+                ' filehead and rejects the file if they differ.
+                WriteLine(1, filehead)
+                ' WriteLine separates fields with commas, puts quotes around strings and ends each row
+                ' with a line break. Input reads field by field, so only the field order matters to
+                ' the loader, not the line layout.
+                WriteLine(1, today1.Value, Dud1.Text, LimitUD1.Value, RSud1.Value)
+                WriteLine(1, today2.Value, Dud2.Text, LimitUD2.Value, RSud2.Value)
+                WriteLine(1, today3.Value, Dud3.Text, LimitUD3.Value, RSud3.Value)
+                WriteLine(1, today4.Value, Dud4.Text, LimitUD4.Value, RSud4.Value)
+                WriteLine(1, today5.Value, Dud5.Text, LimitUD5.Value, RSud5.Value)
+                WriteLine(1, today6.Value, Dud6.Text, LimitUD6.Value, RSud6.Value)
+                WriteLine(1, today7.Value, Dud7.Text, LimitUD7.Value, RSud7.Value)
+                WriteLine(1, today8.Value, Dud8.Text, LimitUD8.Value, RSud8.Value)
+                WriteLine(1, today9.Value, Dud9.Text, LimitUD9.Value, RSud9.Value)
+                WriteLine(1, today10.Value, Dud10.Text, LimitUD10.Value, RSud10.Value)
+                WriteLine(1, today11.Value, Dud11.Text, LimitUD11.Value, RSud11.Value)
+                WriteLine(1, today12.Value, Dud12.Text, LimitUD12.Value, RSud12.Value)
+                WriteLine(1, today13.Value, Dud13.Text, LimitUD13.Value, RSud13.Value)
+                WriteLine(1, today14.Value, Dud14.Text, LimitUD14.Value, RSud14.Value)
+                WriteLine(1, today15.Value, Dud15.Text, LimitUD15.Value, RSud15.Value)
+                FileClose(1)
+                MsgBox("Data Saved", MsgBoxStyle.OkOnly, "Action Performed")
+            Catch
+                MsgBox("File Error", MsgBoxStyle.OkOnly, "File Alert!")
+                FileClose(1)
+            End Try
         Else
             xstr = "Cancel"
             MsgBox("File " & xstr, MsgBoxStyle.OkOnly, "File Alert!")

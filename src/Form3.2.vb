@@ -352,14 +352,19 @@ Partial Public Class Form3
         SaveFileDialog1.Filter = "DRJ files(*.drj)|*.drj|text files(*.txt)|*.txt"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Loadfile = SaveFileDialog1.FileName
-            FileOpen(1, Loadfile, OpenMode.Output)
-            WriteLine(1, filehead)
-            WriteLine(1, stknum)
-            For i = 1 To stknum
-                WriteLine(1, GetRow(i))
-            Next
-            FileClose(1)
-            MsgBox("Data Saved", MsgBoxStyle.OkOnly, "Action Performed")
+            Try
+                FileOpen(1, Loadfile, OpenMode.Output)
+                WriteLine(1, filehead)
+                WriteLine(1, stknum)
+                For i = 1 To stknum
+                    WriteLine(1, GetRow(i))
+                Next
+                FileClose(1)
+                MsgBox("Data Saved", MsgBoxStyle.OkOnly, "Action Performed")
+            Catch
+                MsgBox("File Error", MsgBoxStyle.OkOnly, "File Alert!")
+                FileClose(1)
+            End Try
         Else
             xstr = "Cancel"
             MsgBox("File " & xstr, MsgBoxStyle.OkOnly, "File Alert!")

@@ -15,6 +15,8 @@ Public Class Form1Tests
     Public Sub MainWindowStartsWithItsValues()
         Ui.Run(
             Sub()
+                ' Where the day is written before the month, the date is still today's.
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
                 Dim f = Analyzer()
                 Assert.True(f.IntroBox.Visible)
                 Assert.Equal("Version 1.1", f.versionLabel.Text)
@@ -136,6 +138,14 @@ Public Class Form1Tests
                 Assert.Equal(1D, f.CalValYd.Value)
                 f.DayCycUD.Value = -2
                 Assert.Equal("Alert!: Days Up/Dn inconsistent with Y'day", Ui.Alerts.Last)
+                ' Tomorrow after a Friday is a Monday, whose row scores an up day 37 where Friday's scores it -22:
+                ' a tenth of 3.25 * (0.585 * 0.05 * row - 1.125), rounded, is -0.6 after a Thursday and 0 after a Friday.
+                f.CalValMon.Value = 0 : f.CalValYd.Value = 0
+                f.DayCycUD.Value = 1
+                Dim thursday = CDbl(f.TomVal.Text)
+                f.day7 = 5
+                f.DayCycUD.Value = 0 : f.DayCycUD.Value = 1
+                Assert.Equal({-0.6, 0}, {thursday, CDbl(f.TomVal.Text)})
             End Sub)
     End Sub
 
