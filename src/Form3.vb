@@ -262,4 +262,14 @@ Partial Public Class Form3
     ''' form.
     ''' </summary>
     Private components As System.ComponentModel.IContainer
+
+#Region " Windows Form Designer generated code "
+
+    Public Sub New()
+        MyBase.New()
+
+        InitializeComponent()
+    End Sub
+
+#End Region
 End Class

@@ -3,10 +3,6 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
     Private Sub CurLevelS_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurLevelS.ValueChanged
         CalcTechVal(3)
     End Sub

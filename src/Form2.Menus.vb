@@ -1,6 +1,10 @@
+Imports System.Drawing.Printing
+Imports Microsoft.Win32
+
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+#Region "MENU"
 
 #Region " F1-file menu subroutines "
 
@@ -213,6 +217,8 @@ Partial Public Class Form2
             MsgBox("User's Guide file not found; please read the User's Guide on the Sam Sample web site.", MsgBoxStyle.OkOnly, "Help Alert!")
         End If
     End Sub
+
+#End Region
 
 #End Region
 

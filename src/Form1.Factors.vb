@@ -137,8 +137,4 @@ Partial Public Class Form1
     ''' </summary>
     Public dayMon2() As Single = New Single() {0.0, 1.0, -0.8, 0.65, -1.0, 0.35}
 
-#Region " Controls "
-
-#End Region
-
 End Class
