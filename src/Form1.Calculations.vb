@@ -21,40 +21,40 @@ Partial Public Class Form1
 
         IntroBox_Init()
 
-        SupportD.Value = CInt(DJ(0))
-        CurLevelD.Value = CInt(DJ(1))
-        ResistD.Value = CInt(DJ(2))
+        SupportD.Value = DJ(0)
+        CurLevelD.Value = DJ(1)
+        ResistD.Value = DJ(2)
 
-        SupportN.Value = CInt(NAS(0))
-        CurLevelN.Value = CInt(NAS(1))
-        ResistN.Value = CInt(NAS(2))
+        SupportN.Value = NAS(0)
+        CurLevelN.Value = NAS(1)
+        ResistN.Value = NAS(2)
 
-        SupportS.Value = CInt(SP(0))
-        CurLevelS.Value = CInt(SP(1))
-        ResistS.Value = CInt(SP(2))
+        SupportS.Value = SP(0)
+        CurLevelS.Value = SP(1)
+        ResistS.Value = SP(2)
 
-        SupportBK.Value = CInt(BK(0))
-        CurLevelBK.Value = CInt(BK(1))
-        ResistBK.Value = CInt(BK(2))
+        SupportBK.Value = BK(0)
+        CurLevelBK.Value = BK(1)
+        ResistBK.Value = BK(2)
 
         ' Zeroing first lets the Catch block tell which date parts were read before the failure.
-        mnth = 0S : day31 = 0S : day7 = 0S : yr = 0S
+        mnth = 0 : day31 = 0 : day7 = 0 : yr = 0
 
         Try
-            mnth = (Month(Today))
-            day31 = (Day(Today))
-            day7 = CByte(Weekday(Today, FirstDayOfWeek.Sunday))
+            mnth = Month(Today)
+            day31 = Day(Today)
+            day7 = Weekday(Today, FirstDayOfWeek.Sunday)
             ' Weekday with Sunday first returns 1..7. This remaps the result so Monday is 1 and
             ' Sunday is 7, e.g. Wednesday 4 becomes 3.
             If day7 < 2 Then
-                day7 = 7S
+                day7 = 7
             Else
-                day7 = CByte(day7 - 1S)
+                day7 = day7 - 1
             End If
 
             limra0(day7, 7)
 
-            yr = CShort((Year(Today)))
+            yr = CShort(Year(Today))
         Catch
             ' day31 is defaulted only when mnth also failed, and yr only when day7 also failed. A
             ' part read before the failure keeps its value.
@@ -89,7 +89,7 @@ Partial Public Class Form1
 
         InitCal()
 
-        For i = 1S To 4S
+        For i = 1 To 4
             CalcTechVal(i)
         Next i
 
@@ -206,19 +206,19 @@ Partial Public Class Form1
 
         Select Case xy
             Case Is < 15
-                y = -3S
+                y = -3
             Case 15 To 29
-                y = -2S
+                y = -2
             Case 30 To 40
-                y = -1S
+                y = -1
             Case 41 To 59
-                y = 0S
+                y = 0
             Case 60 To 70
-                y = 1S
+                y = 1
             Case 71 To 85
-                y = 2S
+                y = 2
             Case Is > 85
-                y = 3S
+                y = 3
                 tcolor = syscolor(0)
         End Select
 
@@ -237,19 +237,19 @@ Partial Public Class Form1
 
         Select Case xy
             Case Is < -4
-                y = -3S
+                y = -3
             Case -4 To -3
-                y = -2S
+                y = -2
             Case -2 To -1
-                y = -1S
+                y = -1
             Case 0
-                y = 0S
+                y = 0
             Case 1 To 2
-                y = 1S
+                y = 1
             Case 3 To 4
-                y = 2S
+                y = 2
             Case Is > 4
-                y = 3S
+                y = 3
                 tcolor = syscolor(0)
         End Select
 
@@ -264,11 +264,11 @@ Partial Public Class Form1
 
         Select Case obj.Value
             Case Is < 0
-                k = 6S
+                k = 6
             Case 0
-                k = 4S
+                k = 4
             Case Is > 0
-                k = 2S
+                k = 2
         End Select
 
         obj.BackColor = syscolor(k)
@@ -298,7 +298,7 @@ Partial Public Class Form1
         '*** assure symmetry radius is in |x|, with x>0
 
         If dd < 0 Then
-            dd = 0S
+            dd = 0
         ElseIf dd > x Then
             dd = x
         End If
@@ -314,11 +314,11 @@ Partial Public Class Form1
 
         If dd < 0 Then
             dd = -dd
-            sign = -1S
+            sign = -1
         ElseIf dd = 0 Then
-            sign = 0S
+            sign = 0
         Else
-            sign = 1S
+            sign = 1
         End If
 
     End Sub
@@ -336,9 +336,9 @@ Partial Public Class Form1
         Else
             If a < 0 Then
                 a = -a
-                sign = -1S
+                sign = -1
             Else
-                sign = 1S
+                sign = 1
             End If
             ww = (sign * (a + n)) / (a * (n + 1))
         End If
@@ -347,7 +347,7 @@ Partial Public Class Form1
 
     Private Sub filerr(ByVal msg As String)
 
-        MsgBox(msg, 0S, "File Error!")
+        MsgBox(msg, 0, "File Error!")
         ' Closes file number 1 regardless of which file failed.
         FileClose(1)
         cc = False
@@ -356,28 +356,28 @@ Partial Public Class Form1
 
     Private Sub Falert(ByVal msg As String)
 
-        MsgBox(msg, 0S, "File Alert!")
+        MsgBox(msg, 0, "File Alert!")
         cc = False
 
     End Sub
 
     Private Sub Palert(ByVal msg As String)
 
-        MsgBox(msg, 0S, "Program Alert!")
+        MsgBox(msg, 0, "Program Alert!")
         cc = False
 
     End Sub
 
     Private Sub prterr(ByVal msg As String)
 
-        MsgBox(msg, 0S, "Print Error!")
+        MsgBox(msg, 0, "Print Error!")
         cc = False
 
     End Sub
 
     Private Sub actperf(ByVal msg As String)
 
-        MsgBox(msg, 0S, "Action Performed")
+        MsgBox(msg, 0, "Action Performed")
         ' This is the only message that sets cc to True.
         cc = True
 
@@ -385,14 +385,14 @@ Partial Public Class Form1
 
     Private Sub actden(ByVal msg As String)
 
-        MsgBox(msg, 0S, "Action Denied!")
+        MsgBox(msg, 0, "Action Denied!")
         cc = False
 
     End Sub
 
     Private Sub dialert(ByVal msg As String)
 
-        MsgBox(msg, 0S, "diagnostic")
+        MsgBox(msg, 0, "diagnostic")
 
     End Sub
 
@@ -408,10 +408,10 @@ Partial Public Class Form1
 
         '***  defaults for MF selections saved here
 
-        For i = 1S To 10S
+        For i = 1 To 10
             ' Default strengths run from 10 for factor 1 down to 1 for factor 10.
             MFStrgth(i) = CShort(11 - i)
-            MFval(i) = 50S
+            MFval(i) = 50
         Next i
 
         VIXval.Value = VIX_init
@@ -426,22 +426,22 @@ Partial Public Class Form1
 
         CalcMktVal()
 
-        MsgBox(tmpstr, 0S, "Action Performed")
+        MsgBox(tmpstr, 0, "Action Performed")
 
     End Sub
 
     Private Sub MF_set()
 
-        mfStrgth1.Value = CInt(MFStrgth(1)) : mfVal1.Value = CInt(MFval(1))
-        mfStrgth2.Value = CInt(MFStrgth(2)) : mfVal2.Value = CInt(MFval(2))
-        mfStrgth3.Value = CInt(MFStrgth(3)) : mfVal3.Value = CInt(MFval(3))
-        mfStrgth4.Value = CInt(MFStrgth(4)) : mfVal4.Value = CInt(MFval(4))
-        mfStrgth5.Value = CInt(MFStrgth(5)) : mfVal5.Value = CInt(MFval(5))
-        mfStrgth6.Value = CInt(MFStrgth(6)) : mfVal6.Value = CInt(MFval(6))
-        mfStrgth7.Value = CInt(MFStrgth(7)) : mfVal7.Value = CInt(MFval(7))
-        mfStrgth8.Value = CInt(MFStrgth(8)) : mfVal8.Value = CInt(MFval(8))
-        mfStrgth9.Value = CInt(MFStrgth(9)) : mfVal9.Value = CInt(MFval(9))
-        mfStrgth10.Value = CInt(MFStrgth(10)) : mfVal10.Value = CInt(MFval(10))
+        mfStrgth1.Value = MFStrgth(1) : mfVal1.Value = MFval(1)
+        mfStrgth2.Value = MFStrgth(2) : mfVal2.Value = MFval(2)
+        mfStrgth3.Value = MFStrgth(3) : mfVal3.Value = MFval(3)
+        mfStrgth4.Value = MFStrgth(4) : mfVal4.Value = MFval(4)
+        mfStrgth5.Value = MFStrgth(5) : mfVal5.Value = MFval(5)
+        mfStrgth6.Value = MFStrgth(6) : mfVal6.Value = MFval(6)
+        mfStrgth7.Value = MFStrgth(7) : mfVal7.Value = MFval(7)
+        mfStrgth8.Value = MFStrgth(8) : mfVal8.Value = MFval(8)
+        mfStrgth9.Value = MFStrgth(9) : mfVal9.Value = MFval(9)
+        mfStrgth10.Value = MFStrgth(10) : mfVal10.Value = MFval(10)
 
         If MFrev Then
             CheckBox1.CheckState = CheckState.Checked
@@ -466,7 +466,7 @@ Partial Public Class Form1
             x = CShort(OMVwtMF.Value + OMVwtC.Value + OMVwtT.Value)
             ' With all weights at zero the result is 0.
             If x = 0 Then
-                OverVal = 0S
+                OverVal = 0
             Else
                 OverVal = CShort((MarketVal * OMVwtMF.Value + CalVal * OMVwtC.Value + TechVal * OMVwtT.Value))
                 ' Example: MarketVal 40 (weight 2), CalVal 10 (1), TechVal -20 (1) gives 70/4 =
@@ -500,8 +500,8 @@ Partial Public Class Form1
     Private Sub CalcMktVal()
 
         '*** calculates the OVERALL MARKET value of MktValue (-100 <= MktValue <= +100) to display INSTANTLY given UPDATES of DMFs.
-        MarketVal = 0S
-        For i = 1S To 10S
+        MarketVal = 0
+        For i = 1 To 10
             ' A factor value of 50 contributes nothing. With sign 1, strength 10 and value 100,
             ' the term is 500, which becomes 50 after the division by 10.
             MarketVal = CShort(MarketVal + MFsign(i) * MFStrgth(i) * (MFval(i) - 50))
@@ -556,7 +556,7 @@ Partial Public Class Form1
                 z = CShort(ResistBK.Value)
 
                 ' BKX takes no offset control, so its offset is always 0.
-                w = 0S
+                w = 0
                 Calc_wxyz("BKX", w, 3)
                 TValB = w
                 TechValBK.Text = CStr(w)
@@ -568,7 +568,7 @@ Partial Public Class Form1
         x = CShort(TechWtD.Value + TechWtN.Value + TechWtS.Value + TechWtB.Value)
 
         If x = 0 Then
-            TechVal = 0S
+            TechVal = 0
         Else
             ' CShort rounds to even on .5 and raises an overflow error when the weighted sum
             ' leaves the Short range.
@@ -594,7 +594,7 @@ Partial Public Class Form1
         '    and alerts once when the index moves outside the support/resistance range
 
         If z <= x Then
-            w = 0S
+            w = 0
         Else
             Dim v, vp, vm As Short
             Dim c As Short
@@ -606,9 +606,9 @@ Partial Public Class Form1
                 ' Landing exactly on support or resistance gives ±100 but leaves TechF as it was,
                 ' so it neither re-arms nor fires the alert.
                 Case x
-                    w = 100S
+                    w = 100
                 Case z
-                    w = -100S
+                    w = -100
                 Case Is > z
                     v = CShort(xx + z)
                     vp = CShort(v * 1.05)
@@ -628,7 +628,7 @@ Partial Public Class Form1
                         tmpstr = " <5%"
                     End If
                     If Not TechF(idx) Then
-                        MsgBox(id & " is" & tmpstr & " ABOVE Resistance", 0S, "ALERT!")
+                        MsgBox(id & " is" & tmpstr & " ABOVE Resistance", 0, "ALERT!")
                     End If
                     ' While the index stays outside the band, later recalculations keep the flag
                     ' set, so no alert repeats.
@@ -648,7 +648,7 @@ Partial Public Class Form1
                         tmpstr = " <5%"
                     End If
                     If Not TechF(idx) Then
-                        MsgBox(id & " is" & tmpstr & " BELOW Support", 0S, "ALERT!")
+                        MsgBox(id & " is" & tmpstr & " BELOW Support", 0, "ALERT!")
                     End If
                     TechF(idx) = True
                 Case Else
@@ -676,71 +676,71 @@ Partial Public Class Form1
 
         calcQtr()
 
-        z = 2S
-        k = 2S
+        z = 2
+        k = 2
 
         n = CByte(k + 1)
 
         yy = 15.1
 
         Select Case mnth
-            Case 1S
+            Case 1
                 xx = ((122 / yy) + 7) / 2
                 ' With k=2, z=2 and n=3, this is (2*xx - 1/2)/3. For January that is about 4.86.
                 If PEyr Then
                     xx = ((k * xx) - 1 / z) / n
                 End If
-            Case 2S
+            Case 2
                 xx = ((-13 / yy) + 5) / 2
                 If PEyr Then
                     xx = ((k * xx) - 2 / z) / n
                 End If
-            Case 3S
+            Case 3
                 xx = ((89 / yy) + 2) / 2
                 If PEyr Then
                     xx = ((k * xx) + 6 / z) / n
                 End If
-            Case 4S
+            Case 4
                 xx = ((137 / yy) + 2) / 2
                 If PEyr Then
                     xx = ((k * xx) - 6 / z) / n
                 End If
-            Case 5S
+            Case 5
                 xx = ((39 / yy) + 2) / 2
                 If PEyr Then
                     xx = ((k * xx) - 7 / z) / n
                 End If
-            Case 6S
+            Case 6
                 xx = ((-10 / yy) - 2) / 2
                 If PEyr Then
                     xx = ((k * xx) + 3 / z) / n
                 End If
-            Case 7S
+            Case 7
                 xx = ((34 / yy) - 8) / 2
                 If PEyr Then
                     xx = ((k * xx) + 2 / z) / n
                 End If
-            Case 8S
+            Case 8
                 xx = ((25 / yy) - 6) / 2
                 If PEyr Then
                     xx = ((k * xx) + 10 / z) / n
                 End If
-            Case 9S
+            Case 9
                 xx = ((-78 / yy) - 7) / 2
                 If PEyr Then
                     xx = ((k * xx) + 1 / z) / n
                 End If
-            Case 10S
+            Case 10
                 xx = ((104 / yy) - 8) / 2
                 If PEyr Then
                     xx = ((k * xx) + 0 / z) / n
                 End If
-            Case 11S
+            Case 11
                 xx = ((151 / yy) + 4) / 2
                 If PEyr Then
                     xx = ((k * xx) + 10 / z) / n
                 End If
-            Case 12S
+            Case 12
                 xx = ((148 / yy) + 8) / 2
                 If PEyr Then
                     xx = ((k * xx) + 4 / z) / n
@@ -758,27 +758,27 @@ Partial Public Class Form1
 
         '*** given day31, calculates wk
         Select Case day31
-            Case 1S, 2S, 3S, 4S, 5S, 6S, 7S
-                wk = 1S
-            Case 8S, 9S, 10S, 11S, 12S, 13S, 14S
-                wk = 2S
-            Case 15S, 16S, 17S, 18S, 19S, 20S, 21S
-                wk = 3S
-            Case 22S, 23S, 24S, 25S, 26S, 27S, 28S
-                wk = 4S
-            Case 29S, 30S, 31S
-                wk = 5S
+            Case 1, 2, 3, 4, 5, 6, 7
+                wk = 1
+            Case 8, 9, 10, 11, 12, 13, 14
+                wk = 2
+            Case 15, 16, 17, 18, 19, 20, 21
+                wk = 3
+            Case 22, 23, 24, 25, 26, 27, 28
+                wk = 4
+            Case 29, 30, 31
+                wk = 5
         End Select
 
         ' Early weeks of the month carry more weight: 5, 2.5, 1.6, then 1 for weeks 4 and 5.
         Select Case wk
-            Case 1S
+            Case 1
                 xx = 5
-            Case 2S
+            Case 2
                 xx = 2.5
-            Case 3S
+            Case 3
                 xx = 1.6
-            Case 4S, 5S
+            Case 4, 5
                 xx = 1
         End Select
 
@@ -799,29 +799,29 @@ Partial Public Class Form1
     Private Sub calcQtr()
 
         xx = 0
-        Qtr = 0S
+        Qtr = 0
 
         Select Case mnth
-            Case 1S, 2S, 3S
-                Qtr = 1S
+            Case 1, 2, 3
+                Qtr = 1
                 xx = 5
                 If PEyr Then
                     xx = (xx - 1) / 2
                 End If
-            Case 4S, 5S, 6S
-                Qtr = 2S
+            Case 4, 5, 6
+                Qtr = 2
                 xx = 2
                 If PEyr Then
                     xx = (xx - 7) / 2
                 End If
-            Case 7S, 8S, 9S
-                Qtr = 3S
+            Case 7, 8, 9
+                Qtr = 3
                 xx = -6
                 If PEyr Then
                     xx = (xx + 4) / 2
                 End If
-            Case 10S, 11S, 12S
-                Qtr = 4S
+            Case 10, 11, 12
+                Qtr = 4
                 xx = 7
                 If PEyr Then
                     xx = (xx + 6) / 2
@@ -854,7 +854,7 @@ Partial Public Class Form1
             xx = 2 * mondy
         Else
             Select Case ix
-                Case 1S
+                Case 1
                     If d7 = 2 Then                           'sets yday to new mondy value
                         yday = mondy
                         limra(yday, 1)
@@ -862,12 +862,12 @@ Partial Public Class Form1
                         yday = CShort(CalValYd.Value)
                     End If
                     zz = 2 * yday
-                Case 2S
+                Case 2
                     ystr = CalValD.Text
                     ' An empty text counts as 0. Any other non-numeric text makes CShort raise an
                     ' error.
                     If ystr = "" Then
-                        yday = 0S
+                        yday = 0
                     Else
                         yday = CShort(ystr)
                     End If

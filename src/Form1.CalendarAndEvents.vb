@@ -27,7 +27,7 @@ Partial Public Class Form1
         Else : z = 103
         End If
         tun1 = 20
-        CalVal = CShort(tun1 * xx / (z))
+        CalVal = CShort(tun1 * xx / z)
         Call limra(CalVal, 100)
         CalValue.Text = CStr(CalVal)
         Call TextColor(CalVal, CalValue)
@@ -142,9 +142,8 @@ Partial Public Class Form1
         yday = daysUD  ' global Yday
         ' m is tomorrow's weekday, so after a Friday or weekend yd takes Monday's row.
         Call yd(m)     ' Tom Yday
-        yy = (YDval)
-        ' tomv still holds the result of the previous tomw call here, so each call feeds the last
-        ' one and the output depends on how often tomw has run, not only on the current inputs.
+        yy = YDval
+        ' tomv holds tomorrow's day value, which calcDay(m, 2) set above.
         vv = 0.65 * (0.75 * yy + 0.65 * tomv + 0.9 * ss) 'tomv is yesterday's value cal
         z = CalValMon.Value
         Call absin(z)  'bounds z, modifies global sign (-1, 0, 1)
@@ -155,7 +154,7 @@ Partial Public Class Form1
         If j < 2 Then yy = CalValYd.Value Else yy = 0
         If mktmod <> w Then k = 1 Else k = 1
         ' sentx is sent - 50, so sent 80 gives uu = 2 and sent 20 gives -2.
-        uu = CShort(k * sentx) / 15
+        uu = k * sentx / 15
 
         If sent > 60 Or sent < 40 Then
             ' Sentiment outside 40-60 uses dayCyc2, and a zero streak direction is forced to +1 so
@@ -304,7 +303,7 @@ Partial Public Class Form1
                     ' Hdate-3 to Hdate+1 are matched within the same month only. With Hdate 1 the
                     ' days before it are in March and never match, and with Hdate 31 the day after
                     ' (Apr 1) never matches.
-                    Select Case CInt(day31)   ' H: 1, T: 2, W: 3, Th: 0, F: 4, Sat: 5, 6.
+                    Select Case day31   ' H: 1, T: 2, W: 3, Th: 0, F: 4, Sat: 5, 6.
                         Case Is = (Hdate - 3)
                             b4aft = 1
                             Hday = 4 : If (yr = 8) Then opx = 2 : opxstr = "triple witch"
@@ -640,7 +639,7 @@ Partial Public Class Form1
             MFval(ix) = x
         End If
         ' A factor with negative sign uses the inverted colour scale, so 70 colours like 30.
-        If (MFsign(ix) = -1) Then y = CShort(100 - x) Else y = (x)
+        If MFsign(ix) = -1 Then y = CShort(100 - x) Else y = x
         If sv = 0 Then
             Call Map100Color(y)
             obj.BackColor = xcolor
@@ -719,7 +718,7 @@ Partial Public Class Form1
         y = CShort(VIXval.Value)
         ' A VIX equal to VIX_init maps to 50. For example, init 20 and VIX 30 give 75. VIX_init
         ' must be nonzero.
-        x = CShort((50 * y) / VIX_init)
+        x = CShort(50 * y / VIX_init)
         Call limra0(x, 250)
         ' Assigning a different Value raises mfVal10_ValueChanged, which recolours mfVal10 before
         ' its colours are copied. The value must lie within mfVal10's Minimum and Maximum or the
