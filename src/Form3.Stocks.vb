@@ -9,20 +9,11 @@ Partial Public Class Form3
     ' Support collection
     Dim SupTBox(), EntryTBox(), TodayTBox(), ExitTBox(), ResTBox() As System.Windows.Forms.TextBox
 
-    ' Edit and Delete buttons
-
-    ' Sort button
-
-    'Result collection
-
     ' SSS Signal collection
     Dim Signal() As System.Windows.Forms.TextBox
 
-    ' Enter button
-
     ' Labels used in form
     Dim StkLabel(), StkSecLab(), PLab(), TLab() As System.Windows.Forms.Label
-    ' Panel used in form
 
     ''' <summary>
     ''' A free row: no symbol, sector, pattern, term or prices, days 0, limit 1 and no forces.
@@ -33,8 +24,8 @@ Partial Public Class Form3
     ''' Rows 1 to 12 of one control family, each control tagged with its row number.
     ''' </summary>
     Private Function Family(Of T As System.Windows.Forms.Control)(ByVal name As String) As T()
-        Dim c(12) As T
-        For i = 1 To 12
+        Dim c(stkmax) As T
+        For i = 1 To stkmax
             c(i) = CType(Controls.Find(name & i, True)(0), T)
             c(i).Tag = i
         Next
